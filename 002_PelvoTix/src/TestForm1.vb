@@ -1,0 +1,6 @@
+''' <summary>
+''' Empty half of the partial form; InitializeComponent builds every control.
+''' </summary>
+Public Class TestForm1
+
+End Class

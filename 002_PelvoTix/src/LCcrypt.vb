@@ -4,7 +4,7 @@ Option Strict On
 Public Class LCcrypt
     Public Shared Function Encrypt(ByVal source As String, ByVal theKey As Integer) As String
         Dim rand As New Random(theKey)
-        Dim key((source.Length - 1)) As Byte
+        Dim key(System.Text.Encoding.UTF8.GetByteCount(source) - 1) As Byte
         Dim toenc() As Byte = System.Text.Encoding.UTF8.GetBytes(source)
         Dim i As Integer
         ' Populate key

@@ -229,7 +229,7 @@ Public Class VIPCRM
     ''' the reader's row, and &lt;ADDRESS&gt; the address lines, town, county and postcode that are
     ''' not empty, one to a line.
     ''' </summary>
-    Public Sub SubstituteKeywords(ByVal reader As OleDbDataReader, ByVal rtb As RichTextBox)
+    Public Sub SubstituteKeywords(ByVal reader As OleDbDataReader, ByVal rtb As RichTextBoxPrintCtrl.RichTextBoxPrintCtrl.RichTextBoxPrintCtrl)
         Dim rtf As String = rtb.Rtf
         Dim address As New List(Of String)
 

@@ -6,6 +6,24 @@ Namespace RichTextBoxPrintCtrl
         Inherits RichTextBox
 
         ''' <summary>
+        ''' Mono writes a character past U+00FF as \'hhhh, which no reader takes back, so the RTF
+        ''' that it gives has such a character as \uN? instead, as RTF writes it.
+        ''' </summary>
+        Public Shadows Property Rtf As String
+            Get
+                Dim value As String = MyBase.Rtf
+                For Each c As Char In Text.Distinct()
+                    Dim code As Integer = AscW(c)
+                    If code > 255 Then value = value.Replace("\'" & Hex(code), "\u" & (code - If(code > 32767, 65536, 0)).ToString & "?")
+                Next
+                Return value
+            End Get
+            Set(ByVal value As String)
+                MyBase.Rtf = value
+            End Set
+        End Property
+
+        ''' <summary>
         ''' Draws the text from charFrom up to charTo within e.MarginBounds and returns the index of
         ''' the first character that did not fit, or charTo when all of it did.
         ''' </summary>

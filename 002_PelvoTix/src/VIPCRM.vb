@@ -74,8 +74,9 @@ Public Class VIPCRM
         SetupForm(Me)
         ssStatus.Text = ""
 
+        ' Closed once loaded: a close from within Load is lost under Mono.
         If Not StartUp() Then
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
             Exit Sub
         End If
 

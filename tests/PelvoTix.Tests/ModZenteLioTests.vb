@@ -58,12 +58,12 @@ Public Class ModZenteLioTests
     Public Sub TitleCaseRaisesNamesAndFollowsTheSetting()
         Assert.Equal("McLeod MacDonald O'Connor", TitleCase("mcleod macdonald o'connor"))
         Assert.Equal("Flat 12 Mill Lane", TitleCase("flat  12   mill lane"))
-        Dim saved As Boolean = PelvoTix.My.MySettings.Default.TitleCase
+        Dim saved As Boolean = Settings.TitleCase
         Try
-            PelvoTix.My.MySettings.Default.TitleCase = False
+            Settings.TitleCase = False
             Assert.Equal("mill  lane", TitleCase("mill  lane"))
         Finally
-            PelvoTix.My.MySettings.Default.TitleCase = saved
+            Settings.TitleCase = saved
         End Try
     End Sub
 

@@ -9,8 +9,8 @@ Partial Public Class ComprehensiveContactBased
 
     Private Sub btnExportLayout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExportLayout.Click
 
-        ExportCurrentLayout("c:\layout.txt")
-        Diagnostics.Process.Start("c:\layout.txt")
+        ExportCurrentLayout(My.Computer.FileSystem.CombinePath(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "layout.txt"))
+        Diagnostics.Process.Start(My.Computer.FileSystem.CombinePath(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "layout.txt"))
 
     End Sub
 

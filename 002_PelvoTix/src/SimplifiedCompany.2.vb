@@ -2,9 +2,9 @@ Partial Public Class SimplifiedCompany
     Inherits System.Windows.Forms.Form
 
     Private Sub btnExportLayout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExportLayout.Click
-        ExportCurrentLayout("c:\layout.txt")
+        ExportCurrentLayout(My.Computer.FileSystem.CombinePath(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "layout.txt"))
         ' Opens the file in the program associated with its extension.
-        Process.Start("c:\layout.txt")
+        Process.Start(My.Computer.FileSystem.CombinePath(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "layout.txt"))
     End Sub
 
 

@@ -2,8 +2,8 @@ Partial Public Class SimplifiedContact
     Inherits System.Windows.Forms.Form
 
     Private Sub btnExportLayout_Click(sender As Object, e As EventArgs) Handles btnExportLayout.Click
-        ExportCurrentLayout("c:\layout.txt")
-        Process.Start("c:\layout.txt")
+        ExportCurrentLayout(My.Computer.FileSystem.CombinePath(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "layout.txt"))
+        Process.Start(My.Computer.FileSystem.CombinePath(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "layout.txt"))
     End Sub
 
     Public Sub ExportCurrentLayout(csvfile As String)

@@ -33,7 +33,7 @@ Public Class frmAbout
         End If
 
         ' Get Logo
-        Dim strDir2 As String = My.Application.Info.DirectoryPath & "\system\zentelio.bmp"
+        Dim strDir2 As String = My.Computer.FileSystem.CombinePath(My.Computer.FileSystem.CombinePath(My.Application.Info.DirectoryPath, "system"), "zentelio.bmp")
 
         If My.Computer.FileSystem.FileExists(strDir2) Then
             ' The file exists.

@@ -41,6 +41,7 @@ Partial Class frmLogin
         '
         'tbUsername
         '
+        Me.tbUsername.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.tbUsername.Location = New System.Drawing.Point(90, 15)
         Me.tbUsername.Size = New System.Drawing.Size(190, 20)
         Me.tbUsername.TabIndex = 0

@@ -202,3 +202,24 @@ Friend Module Program
     End Function
 
 End Module
+
+Friend Module Companies
+
+    ''' <summary>
+    ''' A new company made on the main screen, which selects it; its CID.
+    ''' </summary>
+    Friend Function CreateCompany(ByVal name As String) As String
+        StartProgram()
+        Main.tcContacts.SelectedTab = Main.tpCompany
+        Main.tbCompanyName.Text = name
+        Main.tbCompanyAddressLine1.Text = "1 High Street"
+        Main.tbCompanyAddressLine2.Text = ""
+        Main.tbCompanyTown.Text = "Leeds"
+        Main.tbCompanyPostcode.Text = "LS1 1AA"
+        Main.tbContact1FirstName.Text = "Sean"
+        Main.tbContact1LastName.Text = "O'Brien"
+        Main.btnAddCompany.PerformClick()
+        Return Main.CompanyID
+    End Function
+
+End Module

@@ -37,8 +37,6 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbCommand
-        Private ReadOnly m_inner As New SqliteCommand
-        Private m_connection As OleDbConnection
 
         Public Sub New()
         End Sub
@@ -49,40 +47,41 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Property CommandText As String
-            Get
-                Return m_inner.CommandText
-            End Get
-            Set(ByVal value As String)
-                m_inner.CommandText = value
-            End Set
-        End Property
-
         Public Property Connection As OleDbConnection
-            Get
-                Return m_connection
-            End Get
-            Set(ByVal value As OleDbConnection)
-                m_connection = value
-                m_inner.Connection = value.Inner
-            End Set
-        End Property
-
-        ''' <summary>
-        ''' The ? placeholders take these values by position; the names are not used.
-        ''' </summary>
-        Public ReadOnly Property Parameters As SqliteParameterCollection
-            Get
-                Return m_inner.Parameters
-            End Get
-        End Property
+        Public ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Function ExecuteNonQuery() As Integer
-            Return m_inner.ExecuteNonQuery()
+            Return Prepare().ExecuteNonQuery()
         End Function
 
         Public Function ExecuteReader() As OleDbDataReader
-            Return New OleDbDataReader(m_inner.ExecuteReader())
+            Return New OleDbDataReader(Prepare().ExecuteReader())
         End Function
+
+        ' OleDb binds the ? marks by position, whatever the parameters' names; SQLite does so for
+        ' parameters without a name.
+        Private Function Prepare() As SqliteCommand
+            Dim command As New SqliteCommand(CommandText, Connection.Inner)
+            For Each value As Object In Parameters.Values
+                command.Parameters.AddWithValue(Nothing, value)
+            Next
+            Return command
+        End Function
+    End Class
+
+    Public Class OleDbParameterCollection
+        Friend ReadOnly Values As New List(Of Object)
+
+        ''' <summary>
+        ''' The name is not used: the values take the ? marks in the order they are added.
+        ''' </summary>
+        Public Sub AddWithValue(ByVal name As String, ByVal value As Object)
+            Values.Add(value)
+        End Sub
+
+        Public Sub Clear()
+            Values.Clear()
+        End Sub
     End Class
 
     Public Class OleDbDataReader

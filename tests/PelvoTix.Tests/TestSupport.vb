@@ -201,6 +201,17 @@ Friend Module Program
         Return result
     End Function
 
+    Friend Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Settings.DBLocation),
+              cmd As New Mono.Data.Sqlite.SqliteCommand(sql, connection)
+            For Each value As Object In values
+                cmd.Parameters.AddWithValue("?", value)
+            Next
+            connection.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
 End Module
 
 Friend Module Companies

@@ -414,8 +414,8 @@ Public Class frmTemplateEditor
         End If
 
         Dim Path As String = My.Computer.FileSystem.GetParentPath(My.Settings.DBLocation)
-        ' Templates sit in a Templates folder beside the database file.
-        Dim FullFileName As String = My.Computer.FileSystem.CombinePath(Path & "\Templates", newname & ".rtf")
+        ' Templates sit in the templates folder beside the database file.
+        Dim FullFileName As String = My.Computer.FileSystem.CombinePath(Path & "\templates", newname & ".rtf")
         Try
             rtbReport.SaveFile(FullFileName, RichTextBoxStreamType.RichText)
             ssStatus.Text = "Template " & newname & " saved successfully"
@@ -431,8 +431,8 @@ Public Class frmTemplateEditor
         flp.Controls.Clear()
         lbFLPHeader.Text = "Existing Templates"
         Dim DefaultFolder As String = My.Computer.FileSystem.GetParentPath(My.Settings.DBLocation) & "\templates\"
-        ' Only .rtf files directly in the templates folder are listed. Windows paths ignore case,
-        ' so this folder is the same one Save As writes to as "Templates".
+        ' Only .rtf files directly in the templates folder are listed, the folder that Save As
+        ' writes to.
         For Each FullFileName As String In My.Computer.FileSystem.GetFiles(DefaultFolder, Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly, "*.rtf")
             If My.Computer.FileSystem.GetName(FullFileName).StartsWith("~") Then
                 'This technique avoids temp files when the file is open in word

@@ -87,6 +87,13 @@ Friend NotInheritable Class Ui
                          End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A click on a control that has no PerformClick, such as a LinkLabel.
+    ''' </summary>
+    Friend Shared Sub Click(ByVal target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
     Friend Shared Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Descendants(c)))
     End Function

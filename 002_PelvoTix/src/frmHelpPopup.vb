@@ -62,7 +62,8 @@ Public Class frmHelpPopup
     End Sub
 
     Private Sub rtbHelp_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rtbHelp.SelectionChanged
-        ' Collapses any selection to the start, so the help text never stays highlighted.
-        rtbHelp.Select(0, 0)
+        ' Collapses any selection to the start, so the help text never stays highlighted. Mono
+        ' raises this event again for the collapse itself, so a collapsed selection is left alone.
+        If rtbHelp.SelectionStart <> 0 OrElse rtbHelp.SelectionLength <> 0 Then rtbHelp.Select(0, 0)
     End Sub
 End Class

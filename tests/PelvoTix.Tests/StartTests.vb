@@ -114,6 +114,7 @@ Public Class StartTests
     <Fact>
     Public Sub DatabaseValidTakesATemplateDatabaseOnly()
         Ui.Run(Sub()
+                   Main.Close()
                    NewDatabase()
                    Assert.True(Main.DatabaseValid())
 

@@ -159,7 +159,8 @@ Friend Module Program
     ''' administrator ADMIN, who logs in: the main screen is shown.
     ''' </summary>
     Friend Sub StartProgram()
-        If Main.Visible Then Exit Sub
+        If Main.Visible AndAlso Main.Username = "ADMIN" AndAlso Main.GetFullNameForUser("ADMIN") = "Jo admin" Then Exit Sub
+        Main.Close()
         UseTestLicence(True)
         NewDatabase()
         AddUser("ADMIN", "pw", True)

@@ -17,6 +17,7 @@ Public Class CompanyTests
                    Main.tbCompanyName.Text = "Acme Ltd"
                    Main.tbCompanyAddressLine1.Text = "1 High Street"
                    Main.tbCompanyTown.Text = "Leeds"
+                   Main.cbCompanyBusinessType.Text = ""
                    Main.tbContact1FirstName.Text = "Sean"
                    Main.tbContact1LastName.Text = "O'Brien"
                    Main.btnAddCompany.PerformClick()

@@ -235,6 +235,7 @@ Friend Module Companies
         Main.tbCompanyAddressLine2.Text = ""
         Main.tbCompanyTown.Text = "Leeds"
         Main.tbCompanyPostcode.Text = "LS1 1AA"
+        Main.cbCompanyBusinessType.Text = ""
         Main.tbContact1FirstName.Text = "Sean"
         Main.tbContact1LastName.Text = "O'Brien"
         Main.btnAddCompany.PerformClick()

@@ -564,8 +564,21 @@ Public Class VIPCRM
             {tbContact1Title, "CContact1Title"}, {tbContact1FirstName, "CContact1FirstName"}, {tbContact1LastName, "CContact1LastName"}}
     End Function
 
-    ' Adds the fields that New and Update write, in the order of their columns.
-    Private Sub AddCompanyParameters(ByVal cmd As OleDbCommand, ByVal columns As List(Of String))
+    ''' <summary>
+    ''' A command with the company's fields as parameters, in the order of columns, then who saves
+    ''' it and when; Nothing, with the status strip saying so, when the company has no name.
+    ''' </summary>
+    Private Function CompanyCommand(ByVal userColumn As String, ByVal timeColumn As String, ByVal columns As List(Of String)) As OleDbCommand
+
+        tbCompanyName.BackColor = Color.White
+        If Trim(tbCompanyName.Text) = "" Then
+            ssStatus.Text = "Please enter a company name"
+            tbCompanyName.BackColor = My.Settings.ColorTextBoxError
+            Return Nothing
+        End If
+
+        Dim cmd As New OleDbCommand
+        cmd.Connection = cnn1
         For Each field As KeyValuePair(Of Control, String) In CompanyFields()
             If field.Value = "CLastContactDate" Then Continue For
             Dim value As String = Trim(field.Key.Text)
@@ -573,6 +586,21 @@ Public Class VIPCRM
             columns.Add(field.Value)
             cmd.Parameters.AddWithValue("@" & field.Value, value)
         Next
+        columns.AddRange({userColumn, timeColumn})
+        cmd.Parameters.AddWithValue("@" & userColumn, Username)
+        cmd.Parameters.AddWithValue("@" & timeColumn, Now)
+        Return cmd
+
+    End Function
+
+    ' The saved company becomes the current one, with its history row.
+    Private Sub CompanySaved(ByVal cid As String, ByVal type As String)
+        CompanyID = cid
+        Company = Trim(tbCompanyName.Text)
+        AddHistory(type)
+        LoadCompanies()
+        SelectCompany(cid)
+        ssStatus.Text = "Company: " & Company & " " & type.ToLower
     End Sub
 
     Private Sub AddHistory(ByVal type As String)
@@ -588,63 +616,24 @@ Public Class VIPCRM
     End Sub
 
     Private Sub btnAddCompany_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddCompany.Click
-
-        tbCompanyName.BackColor = Color.White
-        If Trim(tbCompanyName.Text) = "" Then
-            ssStatus.Text = "Please enter a company name"
-            tbCompanyName.BackColor = My.Settings.ColorTextBoxError
-            Exit Sub
-        End If
-
-        Dim cmd As New OleDbCommand
         Dim columns As New List(Of String)
-        AddCompanyParameters(cmd, columns)
-        columns.AddRange({"CCreateUsername", "CCreateTime"})
-        cmd.Parameters.AddWithValue("@CCreateUsername", Username)
-        cmd.Parameters.AddWithValue("@CCreateTime", Now)
+        Dim cmd As OleDbCommand = CompanyCommand("CCreateUsername", "CCreateTime", columns)
+        If cmd Is Nothing Then Exit Sub
         cmd.CommandText = "INSERT INTO Companies (" & String.Join(",", columns) & ") VALUES (" & String.Join(",", columns.ConvertAll(Function(c) "?")) & ")"
-        cmd.Connection = cnn1
         ExecuteCommand(cmd, "Failure to add company: " & tbCompanyName.Text)
 
         ' The new company is the one with the highest CID.
-        Dim cid As String = QueryValue(New OleDbCommand("SELECT MAX(CID) FROM Companies", cnn1))
-
-        CompanyID = cid
-        Company = Trim(tbCompanyName.Text)
-        AddHistory("CREATED")
-        LoadCompanies()
-        SelectCompany(cid)
-        ssStatus.Text = "Company: " & Company & " created"
-
+        CompanySaved(QueryValue(New OleDbCommand("SELECT MAX(CID) FROM Companies", cnn1)), "CREATED")
     End Sub
 
     Private Sub btnUpdateCompany_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateCompany.Click
-
-        tbCompanyName.BackColor = Color.White
-        If Trim(tbCompanyName.Text) = "" Then
-            ssStatus.Text = "Please enter a company name"
-            tbCompanyName.BackColor = My.Settings.ColorTextBoxError
-            Exit Sub
-        End If
-
-        Dim cmd As New OleDbCommand
         Dim columns As New List(Of String)
-        AddCompanyParameters(cmd, columns)
-        columns.AddRange({"CUpdateUsername", "CUpdateTime"})
-        cmd.Parameters.AddWithValue("@CUpdateUsername", Username)
-        cmd.Parameters.AddWithValue("@CUpdateTime", Now)
+        Dim cmd As OleDbCommand = CompanyCommand("CUpdateUsername", "CUpdateTime", columns)
+        If cmd Is Nothing Then Exit Sub
         cmd.Parameters.AddWithValue("@CID", CompanyID)
         cmd.CommandText = "UPDATE Companies SET " & String.Join(",", columns.ConvertAll(Function(c) c & " = ?")) & " WHERE CID = ?"
-        cmd.Connection = cnn1
         ExecuteCommand(cmd, "Failure to update company: " & Company)
-
-        Dim cid As String = CompanyID
-        Company = Trim(tbCompanyName.Text)
-        AddHistory("UPDATED")
-        LoadCompanies()
-        SelectCompany(cid)
-        ssStatus.Text = "Company: " & Company & " updated"
-
+        CompanySaved(CompanyID, "UPDATED")
     End Sub
 
     Private Sub btnDeleteCompany_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteCompany.Click
@@ -898,15 +887,6 @@ Public Class VIPCRM
         Dim frm As New frmPrintDetails
         frm.ShowDialog()
         LoadDocuments()
-    End Sub
-
-    Private Sub lvDocuments_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvDocuments.DoubleClick
-        If lvDocuments.SelectedItems.Count = 0 Then Exit Sub
-        Try
-            Process.Start(lvDocuments.SelectedItems(0).Tag)
-        Catch ex As Exception
-            MessageBox.Show("Unable to open document " & lvDocuments.SelectedItems(0).Text, "Failure to open document", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End Try
     End Sub
 
 #End Region

@@ -329,18 +329,25 @@ Public Class VIPCRM
     ' The first value that a query gives, or "".
     Private Function QueryValue(ByVal cmd As OleDbCommand) As String
         Dim value As String = ""
+        ReadRows(cmd, "Failure to read from the database", Sub(dr) value = dr(0).ToString)
+        Return value
+    End Function
+
+    ' Runs a query on cnn1 and hands each row to readRow; a failure goes to the error form.
+    Private Sub ReadRows(ByVal cmd As OleDbCommand, ByVal message As String, ByVal readRow As Action(Of OleDbDataReader))
         Try
             cnn1.Open()
-            Dim reader As OleDbDataReader = cmd.ExecuteReader
-            If reader.Read Then value = reader(0).ToString
-            reader.Close()
+            Dim dr As OleDbDataReader = cmd.ExecuteReader
+            Do While dr.Read
+                readRow(dr)
+            Loop
+            dr.Close()
         Catch ex As Exception
-            g_frmError.DBErrorMsg("Failure to read from the database", cmd.CommandText, ex)
+            g_frmError.DBErrorMsg(message, cmd.CommandText, ex)
         Finally
             cnn1.Close()
         End Try
-        Return value
-    End Function
+    End Sub
 
     ' Runs a command on cnn1; a failure goes to the error form.
     Private Sub ExecuteCommand(ByVal cmd As OleDbCommand, ByVal message As String)
@@ -360,23 +367,14 @@ Public Class VIPCRM
 
     Private Sub LoadUsers()
         Dim users As New List(Of UserDetails)
-        Dim strSQL As String = "SELECT * FROM Users WHERE UDeleted = FALSE"
-        Dim cmd As New OleDbCommand(strSQL, cnn1)
-        Try
-            cnn1.Open()
-            Dim dr As OleDbDataReader = cmd.ExecuteReader
-            Do While dr.Read
+        Dim cmd As New OleDbCommand("SELECT * FROM Users WHERE UDeleted = FALSE", cnn1)
+        ReadRows(cmd, "Failure to load users",
+            Sub(dr)
                 Dim user As New UserDetails
                 user.username = LCcrypt.Decrypt(dr(dr.GetOrdinal("UUsername")).ToString, activation.EncryptionKey)
                 user.fullname = DBValueCheck(dr(dr.GetOrdinal("UFirstName")).ToString) & " " & DBValueCheck(dr(dr.GetOrdinal("ULastName")).ToString)
                 users.Add(user)
-            Loop
-            dr.Close()
-        Catch ex As Exception
-            g_frmError.DBErrorMsg("Failure to load users", strSQL, ex)
-        Finally
-            cnn1.Close()
-        End Try
+            End Sub)
 
         ' Stored usernames are encrypted, so they are put in order once read.
         users.Sort(Function(a, b) String.Compare(a.username, b.username))
@@ -386,24 +384,15 @@ Public Class VIPCRM
 
     Private Sub LoadUserFields()
         Dim fields As New List(Of UserField)
-        Dim strSQL As String = "SELECT * FROM UserFields ORDER BY UFNo"
-        Dim cmd As New OleDbCommand(strSQL, cnn1)
-        Try
-            cnn1.Open()
-            Dim dr As OleDbDataReader = cmd.ExecuteReader
-            Do While dr.Read
+        Dim cmd As New OleDbCommand("SELECT * FROM UserFields ORDER BY UFNo", cnn1)
+        ReadRows(cmd, "Failure to load user fields",
+            Sub(dr)
                 Dim field As New UserField
                 field.no = CInt(dr(dr.GetOrdinal("UFNo")))
                 field.name = DBValueCheck(dr(dr.GetOrdinal("UFName")).ToString)
                 field.type = dr(dr.GetOrdinal("UFType")).ToString
                 fields.Add(field)
-            Loop
-            dr.Close()
-        Catch ex As Exception
-            g_frmError.DBErrorMsg("Failure to load user fields", strSQL, ex)
-        Finally
-            cnn1.Close()
-        End Try
+            End Sub)
         fields.Add(New UserField)
         g_UserFields = fields.ToArray
     End Sub
@@ -449,24 +438,15 @@ Public Class VIPCRM
 #Region "Companies"
 
     Private Sub LoadCompanies()
-        Dim strSQL As String = "SELECT * FROM Companies ORDER BY CName"
-        Dim cmd As New OleDbCommand(strSQL, cnn1)
+        Dim cmd As New OleDbCommand("SELECT * FROM Companies ORDER BY CName", cnn1)
         lvCompanies.Items.Clear()
-        Try
-            cnn1.Open()
-            Dim dr As OleDbDataReader = cmd.ExecuteReader
-            Do While dr.Read
+        ReadRows(cmd, "Failure to load companies",
+            Sub(dr)
                 Dim lvitem As New ListViewItem(DBValueCheck(dr(dr.GetOrdinal("CName")).ToString))
                 lvitem.SubItems.Add(Trim(DBValueCheck(dr(dr.GetOrdinal("CContact1FirstName")).ToString) & " " & DBValueCheck(dr(dr.GetOrdinal("CContact1LastName")).ToString)))
                 lvitem.Tag = dr(dr.GetOrdinal("CID")).ToString
                 lvCompanies.Items.Add(lvitem)
-            Loop
-            dr.Close()
-        Catch ex As Exception
-            g_frmError.DBErrorMsg("Failure to load companies", strSQL, ex)
-        Finally
-            cnn1.Close()
-        End Try
+            End Sub)
         ssStatus.Text = lvCompanies.Items.Count.ToString & " companies listed"
     End Sub
 
@@ -496,25 +476,16 @@ Public Class VIPCRM
     ''' Makes the company current, shows its details and tabs and records that it was viewed.
     ''' </summary>
     Private Sub LoadCompany(ByVal cid As String)
-        Dim strSQL As String = "SELECT * FROM Companies WHERE CID = ?"
-        Dim cmd As New OleDbCommand(strSQL, cnn1)
+        Dim cmd As New OleDbCommand("SELECT * FROM Companies WHERE CID = ?", cnn1)
         cmd.Parameters.AddWithValue("@CID", cid)
-        Try
-            cnn1.Open()
-            Dim dr As OleDbDataReader = cmd.ExecuteReader
-            If dr.Read Then
+        ReadRows(cmd, "Failure to load company",
+            Sub(dr)
                 CompanyID = cid
                 Company = DBValueCheck(dr(dr.GetOrdinal("CName")).ToString)
                 For Each field As KeyValuePair(Of Control, String) In CompanyFields()
                     field.Key.Text = DBValueCheck(dr(dr.GetOrdinal(field.Value)).ToString)
                 Next
-            End If
-            dr.Close()
-        Catch ex As Exception
-            g_frmError.DBErrorMsg("Failure to load company", strSQL, ex)
-        Finally
-            cnn1.Close()
-        End Try
+            End Sub)
 
         If CompanyID <> cid Then
             ClearCompany()
@@ -710,13 +681,10 @@ Public Class VIPCRM
 
     Private Sub LoadNotes()
         lvNotes.Items.Clear()
-        Dim strSQL As String = "SELECT * FROM CompanyNotes WHERE CNCID = ? ORDER BY CNID DESC"
-        Dim cmd As New OleDbCommand(strSQL, cnn1)
+        Dim cmd As New OleDbCommand("SELECT * FROM CompanyNotes WHERE CNCID = ? ORDER BY CNID DESC", cnn1)
         cmd.Parameters.AddWithValue("@CNCID", CompanyID)
-        Try
-            cnn1.Open()
-            Dim dr As OleDbDataReader = cmd.ExecuteReader
-            Do While dr.Read
+        ReadRows(cmd, "Failure to load notes",
+            Sub(dr)
                 Dim lvitem As New ListViewItem(FormatDateAndTime(dr(dr.GetOrdinal("CNTakenDateTime")).ToString))
                 lvitem.SubItems.Add(GetFullNameForUser(dr(dr.GetOrdinal("CNUser")).ToString))
                 lvitem.SubItems.Add(dr(dr.GetOrdinal("CNType")).ToString)
@@ -731,13 +699,7 @@ Public Class VIPCRM
                 End Select
                 lvitem.Tag = dr(dr.GetOrdinal("CNID")).ToString
                 lvNotes.Items.Add(lvitem)
-            Loop
-            dr.Close()
-        Catch ex As Exception
-            g_frmError.DBErrorMsg("Failure to load notes", strSQL, ex)
-        Finally
-            cnn1.Close()
-        End Try
+            End Sub)
     End Sub
 
     Private Sub btnNoteAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNoteAdd.Click
@@ -760,13 +722,10 @@ Public Class VIPCRM
 
     Private Sub LoadEvents()
         lvEvents.Items.Clear()
-        Dim strSQL As String = "SELECT * FROM CompanyEvents WHERE CECID = ? ORDER BY CEID"
-        Dim cmd As New OleDbCommand(strSQL, cnn1)
+        Dim cmd As New OleDbCommand("SELECT * FROM CompanyEvents WHERE CECID = ? ORDER BY CEID", cnn1)
         cmd.Parameters.AddWithValue("@CECID", CompanyID)
-        Try
-            cnn1.Open()
-            Dim dr As OleDbDataReader = cmd.ExecuteReader
-            Do While dr.Read
+        ReadRows(cmd, "Failure to load events",
+            Sub(dr)
                 Dim eventTime As String = dr(dr.GetOrdinal("CEEventDateTime")).ToString
                 Dim lvitem As New ListViewItem(FormatDate(eventTime))
                 lvitem.SubItems.Add(If(IsDate(eventTime), Format(CDate(eventTime), "HH:mm"), ""))
@@ -775,13 +734,7 @@ Public Class VIPCRM
                 lvitem.SubItems.Add(dr(dr.GetOrdinal("CEStatus")).ToString)
                 lvitem.Tag = dr(dr.GetOrdinal("CEID")).ToString
                 lvEvents.Items.Add(lvitem)
-            Loop
-            dr.Close()
-        Catch ex As Exception
-            g_frmError.DBErrorMsg("Failure to load events", strSQL, ex)
-        Finally
-            cnn1.Close()
-        End Try
+            End Sub)
     End Sub
 
     ''' <summary>
@@ -839,13 +792,10 @@ Public Class VIPCRM
 
     Private Sub LoadPurchases()
         lvPurchases.Items.Clear()
-        Dim strSQL As String = "SELECT * FROM Purchases WHERE PCID = ? ORDER BY PID"
-        Dim cmd As New OleDbCommand(strSQL, cnn1)
+        Dim cmd As New OleDbCommand("SELECT * FROM Purchases WHERE PCID = ? ORDER BY PID", cnn1)
         cmd.Parameters.AddWithValue("@PCID", CompanyID)
-        Try
-            cnn1.Open()
-            Dim dr As OleDbDataReader = cmd.ExecuteReader
-            Do While dr.Read
+        ReadRows(cmd, "Failure to load purchases",
+            Sub(dr)
                 Dim lvitem As New ListViewItem(FormatDate(dr(dr.GetOrdinal("PDate")).ToString))
                 lvitem.SubItems.Add(DBValueCheck(dr(dr.GetOrdinal("PCode")).ToString))
                 lvitem.SubItems.Add(DBValueCheck(dr(dr.GetOrdinal("PDesc")).ToString))
@@ -854,13 +804,7 @@ Public Class VIPCRM
                 lvitem.SubItems.Add(FormatDouble(dr(dr.GetOrdinal("PTotal")).ToString))
                 lvitem.Tag = dr(dr.GetOrdinal("PID")).ToString
                 lvPurchases.Items.Add(lvitem)
-            Loop
-            dr.Close()
-        Catch ex As Exception
-            g_frmError.DBErrorMsg("Failure to load purchases", strSQL, ex)
-        Finally
-            cnn1.Close()
-        End Try
+            End Sub)
     End Sub
 
     Private Sub btnPurchaseAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPurchaseAdd.Click

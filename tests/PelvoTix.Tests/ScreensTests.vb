@@ -80,6 +80,30 @@ Public Class ScreensTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' File > Open Database: a file that isn't a PelvoTix database is refused and the one in use
+    ''' stays.
+    ''' </summary>
+    <Fact>
+    Public Sub FileOpenDatabaseRefusesAFileThatIsNotOne()
+        Ui.Run(Sub()
+                   CreateCompany("Kept Ltd")
+                   Dim kept As String = Settings.DBLocation
+                   Dim other As String = Path.Combine(Path.GetDirectoryName(kept), "other.mdb")
+                   File.WriteAllText(other, "not a database")
+                   Ui.WhenShown("Open PelvoTix database", Sub(f)
+                                                              Ui.Descendants(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = other
+                                                              Ui.AnswerMessage("Invalid Database", DialogResult.OK)
+                                                              Ui.Descendants(f).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                                                          End Sub)
+                   Main.tsmiOpenDatabase.PerformClick()
+
+                   Assert.Equal(kept, Settings.DBLocation)
+                   Assert.True(Main.DatabaseValid())
+                   Assert.Contains("Kept Ltd", Main.lvCompanies.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub FileNewDatabaseCreatesOneAndPutsItInUse()
         Ui.Run(Sub()

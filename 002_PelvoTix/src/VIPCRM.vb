@@ -156,7 +156,10 @@ Public Class VIPCRM
 
     End Function
 
-    Private Sub SetConnection()
+    ''' <summary>
+    ''' Points cnn1 at the database in use, My.Settings.DBLocation.
+    ''' </summary>
+    Friend Sub SetConnection()
         cnn1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Settings.DBLocation & ";User Id=;Password=;"
     End Sub
 

@@ -51,7 +51,7 @@ Public Class frmNewDB
         Catch ex As Exception
             VIPCRM.g_frmError.DBErrorMsg("Failure to create database: " & path, strSQL, ex)
             ' The database in use stays the one that was.
-            VIPCRM.cnn1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Settings.DBLocation & ";User Id=;Password=;"
+            VIPCRM.SetConnection()
             ssStatus.Text = "Database not created"
             Return False
         Finally

@@ -109,12 +109,7 @@ Public Class ScreensTests
         Ui.Run(Sub()
                    CreateCompany("Old Database Ltd")
                    Dim database As String = Path.Combine(Path.GetDirectoryName(Settings.DBLocation), "Second.mdb")
-                   Ui.WhenShown("PelvoTix: New database", Sub(f)
-                                                              Dim newDB As frmNewDB = DirectCast(f, frmNewDB)
-                                                              newDB.tbDatabase.Text = database
-                                                              newDB.btnCreate.Enabled = True
-                                                              newDB.btnCreate.PerformClick()
-                                                          End Sub)
+                   CreateDatabaseWhenAsked(database)
                    Main.tsmiNewDatabase.PerformClick()
 
                    Assert.Equal(database, Settings.DBLocation)

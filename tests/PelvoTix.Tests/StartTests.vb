@@ -23,12 +23,7 @@ Public Class StartTests
                                                              wizard.btnNext.PerformClick()
                                                              wizard.tbEmail.Text = "jo@example.com"
                                                              wizard.btnNext.PerformClick()
-                                                             Ui.WhenShown("PelvoTix: New database", Sub(n)
-                                                                                                        Dim newDB As frmNewDB = DirectCast(n, frmNewDB)
-                                                                                                        newDB.tbDatabase.Text = database
-                                                                                                        newDB.btnCreate.Enabled = True
-                                                                                                        newDB.btnCreate.PerformClick()
-                                                                                                    End Sub)
+                                                             CreateDatabaseWhenAsked(database)
                                                              wizard.btnNoDatabase.PerformClick()
                                                              wizard.btnNext.PerformClick()
                                                          End Sub)

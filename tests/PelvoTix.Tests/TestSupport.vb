@@ -169,6 +169,18 @@ Friend Module Program
         Assert.True(Main.Visible)
     End Sub
 
+    ''' <summary>
+    ''' Answers frmNewDB with the path, as Browse would fill it in, and Create.
+    ''' </summary>
+    Friend Sub CreateDatabaseWhenAsked(ByVal database As String)
+        Ui.WhenShown("PelvoTix: New database", Sub(f)
+                                                   Dim newDB As frmNewDB = DirectCast(f, frmNewDB)
+                                                   newDB.tbDatabase.Text = database
+                                                   newDB.btnCreate.Enabled = True
+                                                   newDB.btnCreate.PerformClick()
+                                               End Sub)
+    End Sub
+
     Friend Sub LogInWhenAsked(ByVal username As String, ByVal password As String)
         Ui.WhenShown("PelvoTix: Log in", Sub(f)
                                              Dim login As frmLogin = DirectCast(f, frmLogin)

@@ -157,10 +157,11 @@ Public Class VIPCRM
     End Function
 
     ''' <summary>
-    ''' Points cnn1 at the database in use, My.Settings.DBLocation.
+    ''' Points cnn1 at the database file given, by default the one in use, My.Settings.DBLocation.
     ''' </summary>
-    Friend Sub SetConnection()
-        cnn1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Settings.DBLocation & ";User Id=;Password=;"
+    Friend Sub SetConnection(Optional ByVal dbLocation As String = Nothing)
+        If dbLocation Is Nothing Then dbLocation = My.Settings.DBLocation
+        cnn1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dbLocation & ";User Id=;Password=;"
     End Sub
 
     ''' <summary>

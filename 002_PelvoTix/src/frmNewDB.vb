@@ -40,7 +40,7 @@ Public Class frmNewDB
         Try
             ' An empty file is an empty database, which the template's statements then fill.
             IO.File.WriteAllBytes(path, New Byte() {})
-            VIPCRM.cnn1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path & ";User Id=;Password=;"
+            VIPCRM.SetConnection(path)
             VIPCRM.cnn1.Open()
             For Each statement As String In My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.CombinePath(programmer, "PelvoTix.sql")).Split(";"c)
                 strSQL = statement.Trim()

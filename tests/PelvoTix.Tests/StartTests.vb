@@ -115,7 +115,7 @@ Public Class StartTests
 
                    Dim other As String = Path.Combine(Path.GetDirectoryName(Settings.DBLocation), "notes.mdb")
                    File.WriteAllText(other, "These are not the tables you are looking for.")
-                   Main.cnn1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & other & ";User Id=;Password=;"
+                   Main.SetConnection(other)
                    Assert.False(Main.DatabaseValid())
                End Sub)
     End Sub

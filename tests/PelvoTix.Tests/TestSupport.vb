@@ -202,35 +202,34 @@ Friend Module Program
     ''' </summary>
     Friend Function Rows(ByVal sql As String, ByVal ParamArray values() As Object) As List(Of Dictionary(Of String, String))
         Dim result As New List(Of Dictionary(Of String, String))
-        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Settings.DBLocation),
-              cmd As New Mono.Data.Sqlite.SqliteCommand(sql, connection)
-            For Each value As Object In values
-                cmd.Parameters.AddWithValue("?", value)
-            Next
-            connection.Open()
-            Using reader As Mono.Data.Sqlite.SqliteDataReader = cmd.ExecuteReader
-                Do While reader.Read
-                    Dim row As New Dictionary(Of String, String)
-                    For i As Integer = 0 To reader.FieldCount - 1
-                        row(reader.GetName(i)) = reader(i).ToString
-                    Next
-                    result.Add(row)
-                Loop
-            End Using
+        Using cmd As Mono.Data.Sqlite.SqliteCommand = OpenCommand(sql, values), connection As IDisposable = cmd.Connection,
+              reader As Mono.Data.Sqlite.SqliteDataReader = cmd.ExecuteReader
+            Do While reader.Read
+                Dim row As New Dictionary(Of String, String)
+                For i As Integer = 0 To reader.FieldCount - 1
+                    row(reader.GetName(i)) = reader(i).ToString
+                Next
+                result.Add(row)
+            Loop
         End Using
         Return result
     End Function
 
     Friend Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Settings.DBLocation),
-              cmd As New Mono.Data.Sqlite.SqliteCommand(sql, connection)
-            For Each value As Object In values
-                cmd.Parameters.AddWithValue("?", value)
-            Next
-            connection.Open()
+        Using cmd As Mono.Data.Sqlite.SqliteCommand = OpenCommand(sql, values), connection As IDisposable = cmd.Connection
             cmd.ExecuteNonQuery()
         End Using
     End Sub
+
+    ' A command with its values, on its own open connection to the database file in use.
+    Private Function OpenCommand(ByVal sql As String, ByVal values() As Object) As Mono.Data.Sqlite.SqliteCommand
+        Dim cmd As New Mono.Data.Sqlite.SqliteCommand(sql, New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Settings.DBLocation))
+        For Each value As Object In values
+            cmd.Parameters.AddWithValue("?", value)
+        Next
+        cmd.Connection.Open()
+        Return cmd
+    End Function
 
 End Module
 

@@ -12,15 +12,7 @@ Public Class CompanyTests
     <Fact>
     Public Sub ACompanyIsCreatedChangedAndDeletedWithItsHistory()
         Ui.Run(Sub()
-                   StartProgram()
-                   Main.tcContacts.SelectedTab = Main.tpCompany
-                   Main.tbCompanyName.Text = "Acme Ltd"
-                   Main.tbCompanyAddressLine1.Text = "1 High Street"
-                   Main.tbCompanyTown.Text = "Leeds"
-                   Main.cbCompanyBusinessType.Text = ""
-                   Main.tbContact1FirstName.Text = "Sean"
-                   Main.tbContact1LastName.Text = "O'Brien"
-                   Main.btnAddCompany.PerformClick()
+                   CreateCompany("Acme Ltd")
 
                    Dim company As Dictionary(Of String, String) = Rows("SELECT * FROM Companies WHERE CName = 'Acme Ltd'").Single
                    Assert.Equal(company("CID"), Main.CompanyID)

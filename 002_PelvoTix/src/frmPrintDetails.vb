@@ -281,12 +281,16 @@ Public Class frmPrintDetails
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         If PrintDialog1.ShowDialog = DialogResult.OK Then
+            ' Under Mono a preview leaves its own controller on the shared PrintDocument1.
+            PrintDocument1.PrintController = New Printing.StandardPrintController
             PrintDocument1.Print()
         End If
     End Sub
 
     Private Sub btnPrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintPreview.Click
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
+        ' Gives PrintDocument1 the preview's controller again, which a print replaced.
+        PrintPreviewDialog1.Document = PrintDocument1
         PrintPreviewDialog1.ShowDialog()
     End Sub
 

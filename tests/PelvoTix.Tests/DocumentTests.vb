@@ -15,18 +15,19 @@ Public Class DocumentTests
         Return print
     End Function
 
-    Private Shared Function PdfPages(ByVal pdf As String) As Integer
-        Dim info As New ProcessStartInfo("pdfinfo", """" & pdf & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+    ' The text of a PDF, each page ended by a form feed.
+    Private Shared Function PdfText(ByVal pdf As String) As String
+        Dim info As New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Using p As Process = Process.Start(info)
             Dim output As String = p.StandardOutput.ReadToEnd
             p.WaitForExit()
-            Return CInt(Text.RegularExpressions.Regex.Match(output, "Pages:\s+(\d+)").Groups(1).Value)
+            Return output
         End Using
     End Function
 
     ''' <summary>
-    ''' The letter is filled with the company, its address one line to each part, and printed: a
-    ''' PDF appears with as many pages as were printed.
+    ''' The letter is filled with the company, its address one line to each part, previewed and then
+    ''' printed: a PDF of the letter appears on the printer, with as many pages as were printed.
     ''' </summary>
     <Fact>
     Public Sub TheLetterIsFilledForTheCompanyAndPrinted()
@@ -41,6 +42,10 @@ Public Class DocumentTests
                    Dim before As New HashSet(Of String)(If(Directory.Exists(folder), Directory.GetFiles(folder), {}))
                    Dim pages As Integer = 0
                    AddHandler print.PrintDocument1.PrintPage, Sub() pages += 1
+                   Ui.WhenShown(print.PrintPreviewDialog1.Text, Sub(f) f.Close())
+                   print.btnPrintPreview.PerformClick()
+                   Assert.Equal(1, pages)
+                   pages = 0
                    Ui.WhenShown("Print", Sub(f) f.DialogResult = DialogResult.OK)
                    print.btnPrint.PerformClick()
                    Assert.Equal(1, pages)
@@ -53,7 +58,9 @@ Public Class DocumentTests
                    Next
                    Assert.NotNull(pdf)
                    Threading.Thread.Sleep(500)
-                   Assert.Equal(pages, PdfPages(pdf))
+                   Dim text As String = PdfText(pdf)
+                   Assert.Contains("Print Ltd", text)
+                   Assert.Equal(pages, text.Count(Function(c) c = vbFormFeed))
                    print.ChangeMade = False
                    print.Close()
                End Sub)

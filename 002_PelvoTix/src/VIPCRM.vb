@@ -130,6 +130,7 @@ Public Class VIPCRM
         Dim frm As New frmMessage
         frm.Message = "Loading PelvoTix..."
         frm.Show()
+        Application.DoEvents() ' paints the message before the loading starts
         LoadGlobals()
         frm.Close()
 
@@ -223,7 +224,14 @@ Public Class VIPCRM
         Return user
     End Function
 
+    ''' <summary>
+    ''' Under Mono a dialog disables every form already open, the hidden help form among them: help
+    ''' is enabled again, so that it can be read and closed while a dialog is open. Closed before the
+    ''' login, the help form is disposed, and is made again.
+    ''' </summary>
     Public Sub DisplayHelp(ByVal screenNo As String)
+        If m_frmHelp.IsDisposed Then m_frmHelp = New frmHelpPopup
+        m_frmHelp.Enabled = True
         m_frmHelp.HelpScreen(screenNo)
         m_frmHelp.Show()
         m_frmHelp.BringToFront()
@@ -489,6 +497,7 @@ Public Class VIPCRM
                 For Each field As KeyValuePair(Of Control, String) In CompanyFields()
                     field.Key.Text = DBValueCheck(dr(dr.GetOrdinal(field.Value)).ToString)
                 Next
+                tbLastContactDate.Text = FormatDate(tbLastContactDate.Text)
             End Sub)
 
         If CompanyID <> cid Then
@@ -661,16 +670,25 @@ Public Class VIPCRM
         ShowTypeMaint("RB")
     End Sub
 
-    ' The combos keep what they show while their lists reload.
+    ' After their lists reload, the combos keep a name that is still listed. One that was renamed or
+    ' deleted gives way to what the current company now holds, or for a new one to NOT SPECIFIED.
     Private Sub ShowTypeMaint(ByVal dbType As String)
         Dim frm As New frmDBTypeMaint
         frm.DBType = dbType
         frm.ShowDialog()
-        Dim businessType As String = cbCompanyBusinessType.Text
-        Dim referredBy As String = cbCompanyReferredBy.Text
+        Dim shown As New Dictionary(Of ComboBox, String) From {{cbCompanyBusinessType, cbCompanyBusinessType.Text}, {cbCompanyReferredBy, cbCompanyReferredBy.Text}}
         LoadCompanyCombos()
-        cbCompanyBusinessType.Text = businessType
-        cbCompanyReferredBy.Text = referredBy
+        For Each cb As ComboBox In shown.Keys
+            If cb.FindStringExact(shown(cb)) >= 0 Then
+                cb.Text = shown(cb)
+            ElseIf CompanyID = "" Then
+                cb.Text = "NOT SPECIFIED"
+            Else
+                Dim cmd As New OleDbCommand("SELECT " & CompanyFields()(cb) & " FROM Companies WHERE CID = ?", cnn1)
+                cmd.Parameters.AddWithValue("@CID", CompanyID)
+                cb.Text = DBValueCheck(QueryValue(cmd))
+            End If
+        Next
     End Sub
 
     Private Sub btnCompanyContacted_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompanyContacted.Click

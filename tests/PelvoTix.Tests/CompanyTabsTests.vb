@@ -52,6 +52,11 @@ Public Class CompanyTabsTests
                    Dim note As Dictionary(Of String, String) = Rows("SELECT * FROM CompanyNotes WHERE CNCID = ?", cid).Single
                    Assert.Equal("Contact made on: " & Format(Today, "dd-MMM-yy") & " by Phone: Spoke to Sean", note("CNDetail"))
                    Assert.Equal("SYSTEM", note("CNType"))
+
+                   ' Loaded again, the company shows the date as the contact screen did.
+                   CreateCompany("Other Ltd")
+                   Main.lvCompanies.Items.Cast(Of ListViewItem).Single(Function(i) CStr(i.Tag) = cid).Selected = True
+                   Assert.Equal(Format(Today, "dd-MMM-yy"), Main.tbLastContactDate.Text)
                End Sub)
     End Sub
 

@@ -6,39 +6,50 @@ Imports PelvoTix
 ''' </summary>
 Public Class MaintenanceTests
 
+    ' The business types from the New button beside the main screen's combo; steps are taken on
+    ' the maintenance screen, which is then closed.
+    Private Shared Sub BusinessTypes(ByVal steps As Action(Of frmDBTypeMaint))
+        Ui.WhenShown("PelvoTix: Business Type Maintenance", Sub(f)
+                                                                steps(DirectCast(f, frmDBTypeMaint))
+                                                                f.Close()
+                                                            End Sub)
+        Main.btnNewBusinessType.PerformClick()
+    End Sub
+
     ''' <summary>
-    ''' Maintenance > Business Types: a new type, renamed (its companies follow), then deleted (its
-    ''' companies fall back to NOT SPECIFIED).
+    ''' A new business type, renamed (its companies follow), then deleted (its companies fall back to
+    ''' NOT SPECIFIED): each time the main screen shows what the company now holds.
     ''' </summary>
     <Fact>
     Public Sub ABusinessTypeIsAddedRenamedAndDeleted()
         Ui.Run(Sub()
                    Dim cid As String = CreateCompany("Types Ltd")
-                   Ui.WhenShown("PelvoTix: Business Type Maintenance", Sub(f)
-                                                                           Dim types As frmDBTypeMaint = DirectCast(f, frmDBTypeMaint)
-                                                                           Ui.AnswerInput("New Business Type", "retail")
-                                                                           types.btnNewType.PerformClick()
-                                                                           f.Close()
-                                                                       End Sub)
-                   Main.tsmiBusinessTypes.PerformClick()
+                   BusinessTypes(Sub(types)
+                                     Ui.AnswerInput("New Business Type", "retail")
+                                     types.btnNewType.PerformClick()
+                                 End Sub)
                    Main.cbCompanyBusinessType.Text = "RETAIL"
                    Main.btnUpdateCompany.PerformClick()
 
-                   Dim maint As New frmDBTypeMaint
-                   maint.DBType = "BT"
-                   maint.Show()
-                   maint.lvTypes.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "RETAIL").Selected = True
-                   Assert.Equal("1 contact uses Business Type 'RETAIL'", maint.lbCompaniesUsingType.Text)
-                   Ui.AnswerInput("Update Business Type", "wholesale")
-                   maint.btnUpdateType.PerformClick()
+                   Dim usedBy As String = ""
+                   BusinessTypes(Sub(types)
+                                     types.lvTypes.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "RETAIL").Selected = True
+                                     usedBy = types.lbCompaniesUsingType.Text
+                                     Ui.AnswerInput("Update Business Type", "wholesale")
+                                     types.btnUpdateType.PerformClick()
+                                 End Sub)
+                   Assert.Equal("1 contact uses Business Type 'RETAIL'", usedBy)
                    Assert.Equal("WHOLESALE", Rows("SELECT * FROM Companies WHERE CID = ?", cid).Single()("CBusinessType"))
+                   Assert.Equal("WHOLESALE", Main.cbCompanyBusinessType.Text)
 
-                   maint.lvTypes.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "WHOLESALE").Selected = True
-                   Ui.AnswerMessage("Confirm deletion", DialogResult.Yes)
-                   maint.btnDelType.PerformClick()
+                   BusinessTypes(Sub(types)
+                                     types.lvTypes.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "WHOLESALE").Selected = True
+                                     Ui.AnswerMessage("Confirm deletion", DialogResult.Yes)
+                                     types.btnDelType.PerformClick()
+                                 End Sub)
                    Assert.Equal("NOT SPECIFIED", Rows("SELECT * FROM Companies WHERE CID = ?", cid).Single()("CBusinessType"))
                    Assert.Empty(Rows("SELECT * FROM BusinessTypes WHERE BTName = 'WHOLESALE'"))
-                   maint.Close()
+                   Assert.Equal("NOT SPECIFIED", Main.cbCompanyBusinessType.Text)
                End Sub)
     End Sub
 

@@ -272,7 +272,7 @@ Module ModZenteLio
         'Just check that value is on or after datefrom, no dateto
         If IsDate(datefromval) And Not IsDate(datetoval) Then
 
-            dfrom = CDate(datefromval & " 00:00:00")
+            dfrom = CDate(datefromval)
             datefromval = Format(dfrom, "dd-MMM-yyyy")
             dfrom = CDate(datefromval)
 
@@ -290,7 +290,7 @@ Module ModZenteLio
         'Just check that the value is on or before dateto, no datefrom
         If IsDate(datetoval) And Not IsDate(datefromval) Then
 
-            dto = CDate(datetoval & " 00:00:00")
+            dto = CDate(datetoval)
             datetoval = Format(dto, "dd-MMM-yyyy")
             dto = CDate(datetoval)
 
@@ -306,12 +306,16 @@ Module ModZenteLio
         End If
 
 
+        If Not IsDate(datefromval) And Not IsDate(datetoval) Then
+            Return True
+        End If
+
         'Check that date is betwen from and to
 
-        dfrom = CDate(datefromval & " 00:00:00")
+        dfrom = CDate(datefromval)
         datefromval = Format(dfrom, "dd-MMM-yyyy")
         dfrom = CDate(datefromval)
-        dto = CDate(datetoval & " 00:00:00")
+        dto = CDate(datetoval)
         datetoval = Format(dto, "dd-MMM-yyyy")
         dto = CDate(datetoval)
 
@@ -335,9 +339,9 @@ Module ModZenteLio
         Dim pnumberFrom As String = Trim(numberFrom)
         Dim pnumberTo As String = Trim(numberTo)
 
-        Dim valNumberValue As Integer = 0
-        Dim valNumberFrom As Integer = 0
-        Dim valNumberTo As Integer = 0
+        Dim valNumberValue As Double = 0
+        Dim valNumberFrom As Double = 0
+        Dim valNumberTo As Double = 0
 
         'No from or to values
         If pnumberFrom = "" And pnumberTo = "" Then
@@ -353,11 +357,11 @@ Module ModZenteLio
         End If
 
         'Check that number value is in range
-        valNumberValue = CInt(pnumberValue)
+        valNumberValue = CDbl(pnumberValue)
 
         'Just check that the number value is greater than or equal to number from
         If IsNumeric(pnumberFrom) And Not IsNumeric(pnumberTo) Then
-            valNumberFrom = CInt(pnumberFrom)
+            valNumberFrom = CDbl(pnumberFrom)
             If valNumberValue >= valNumberFrom Then
                 Return True
             Else
@@ -367,7 +371,7 @@ Module ModZenteLio
 
         'Just check that the number value is less than or equal to number to
         If IsNumeric(pnumberTo) And Not IsNumeric(pnumberFrom) Then
-            valNumberTo = CInt(pnumberTo)
+            valNumberTo = CDbl(pnumberTo)
             If valNumberValue <= valNumberTo Then
                 Return True
             Else
@@ -375,10 +379,14 @@ Module ModZenteLio
             End If
         End If
 
+        If Not IsNumeric(pnumberFrom) And Not IsNumeric(pnumberTo) Then
+            Return True
+        End If
+
         'Check that number value is in number from and number to
 
-        valNumberFrom = CInt(pnumberFrom)
-        valNumberTo = CInt(pnumberTo)
+        valNumberFrom = CDbl(pnumberFrom)
+        valNumberTo = CDbl(pnumberTo)
 
 
         ' Both bounds are inclusive.

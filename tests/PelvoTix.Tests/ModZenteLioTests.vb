@@ -40,6 +40,8 @@ Public Class ModZenteLioTests
         Assert.True(InDate("09-Dec-2026", "", "10-Dec-2026"))
         Assert.True(InDate("", "", ""))
         Assert.False(InDate("", "10-Dec-2026", ""))
+        Assert.False(InDate("09-Dec-2026", "10-Dec-2026 08:00", ""))
+        Assert.True(InDate("09-Dec-2026", "soon", ""))
     End Sub
 
     <Fact>
@@ -52,6 +54,8 @@ Public Class ModZenteLioTests
         Assert.True(InNumber("x", "", ""))
         Assert.False(InNumber("", "1", ""))
         Assert.False(InNumber("x", "1", "2"))
+        Assert.False(InNumber("10.4", "5", "10"))
+        Assert.True(InNumber("4", "x", ""))
     End Sub
 
     <Fact>

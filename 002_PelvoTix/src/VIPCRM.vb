@@ -968,6 +968,7 @@ Public Class VIPCRM
     Private Sub tsmiAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiAbout.Click
         Dim frm As New frmAbout
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 #End Region

@@ -9,6 +9,13 @@ Public Class frmAbout
 
     End Sub
 
+    Private Sub frmAbout_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If PictureBox1.Image IsNot Nothing Then
+            PictureBox1.Image.Dispose()
+            PictureBox1.Image = Nothing
+        End If
+    End Sub
+
     Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Call standard setup
@@ -37,7 +44,10 @@ Public Class frmAbout
 
         If My.Computer.FileSystem.FileExists(strDir2) Then
             ' The file exists.
-            PictureBox1.Image = Image.FromFile(strDir2)
+            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+            Using imgLogo As Image = Image.FromFile(strDir2)
+                PictureBox1.Image = New Bitmap(imgLogo)
+            End Using
         Else
             ' A missing logo is only logged; the picture box stays empty but still opens the
             ' designer site on click.

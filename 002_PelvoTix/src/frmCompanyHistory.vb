@@ -265,7 +265,7 @@ Public Class frmCompanyHistory
                 If IsDate(sDBDate) Then
                     Dim dtTXDate As Date = CDate(sDBDate)
                     lvitem.SubItems.Add(Format(dtTXDate, "dd-MMM-yy"))
-                    lvitem.SubItems.Add(Format(dtTXDate, "hh:mm:ss"))
+                    lvitem.SubItems.Add(Format(dtTXDate, "HH:mm:ss"))
 
                 Else
 

@@ -61,6 +61,7 @@ Public Class frmContactMade
             cmdTemp.ExecuteNonQuery()
         Catch ex As Exception
             VIPCRM.g_frmError.DBErrorMsg("Failure to update when contact was last contacted: " & VIPCRM.CompanyID & " : " & VIPCRM.Company, cmdTemp.CommandText, ex)
+            Exit Sub
         Finally
             ' The connection is shared, so it is closed in Finally even if Open or the query
             ' throws.
@@ -68,7 +69,7 @@ Public Class frmContactMade
         End Try
 
 
-        ' This runs even when the update above failed, because the Catch does not exit the Sub.
+        ' This runs only when the update above succeeded, because the Catch exits the Sub.
         DateLastContacted = Format(selDate, "dd-MMM-yy")
 
         VIPCRM.AddNote("Contact made on: " & Format(selDate, "dd-MMM-yy") & " by " & cbContactMethod.Text & ": " & tbContactDetail.Text, 1, "SYSTEM", "UNKNOWN")

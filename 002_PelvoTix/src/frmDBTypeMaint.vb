@@ -220,6 +220,7 @@ Public Class frmDBTypeMaint
 
     'User double clicked on a type in the listbox - update it
     Private Sub lvTypes_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvTypes.DoubleClick
+        If Not btnUpdateType.Enabled Then Exit Sub
         UpdateType(lvTypes.SelectedItems(0).Tag, lvTypes.SelectedItems(0).Text)
     End Sub
 
@@ -299,12 +300,13 @@ Public Class frmDBTypeMaint
 
         Catch ex As Exception
             VIPCRM.g_frmError.DBErrorMsg("Unable to update database type:" & NewTypeName, cmd.CommandText, ex)
+            Exit Sub
         Finally
             VIPCRM.cnn1.Close()
         End Try
 
-        ' The list is reloaded even if the update failed. The reload clears the selection and
-        ' resets the buttons.
+        ' The list is reloaded after the update. The reload clears the selection and resets the
+        ' buttons.
         LoadTypeListView()
         ssStatus.Text = EngName & ": " & NewTypeName & " Updated"
 
@@ -480,6 +482,7 @@ Public Class frmDBTypeMaint
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             VIPCRM.g_frmError.DBErrorMsg("Unable to insert new database type: " & EngName & ":" & NewTypeName, cmd.CommandText, ex)
+            Exit Sub
         Finally
             VIPCRM.cnn1.Close()
         End Try

@@ -108,7 +108,7 @@ Public Class frmError
         sb.AppendLine()
         sb.Append(strNow.ToLongDateString())
         sb.Append(" - ")
-        sb.Append(strNow.ToShortDateString)
+        sb.Append(strNow.ToLongTimeString())
         sb.Append(" - ")
         sb.Append("User: ")
         sb.AppendLine(Me.User)

@@ -195,9 +195,9 @@ Public Class frmEventUpdate
                 ' Round-trips through the short date string to drop the time part. The time is
                 ' shown separately in cbEventTime.
                 dtpEventDate.Value = CDate(dt.ToShortDateString)
-                ' The first five characters are matched against the quarter-hour items. A
+                ' The time in HH:mm form is matched against the quarter-hour items. A
                 ' DropDownList combo only takes the text if it equals one of those items.
-                cbEventTime.Text = dt.ToShortTimeString.Substring(0, 5)
+                cbEventTime.Text = dt.ToString("HH:mm")
 
                 cbEventContactMethod.Text = VIPCRM.DBValueCheck(dr(dr.GetOrdinal("CEContactMethod")).ToString)
 
@@ -238,7 +238,7 @@ Public Class frmEventUpdate
         Dim strSQL As String
         Dim strADThlp As String = ""
         ' The value of the selected item (the username) is what is saved as CEAllocatedTo, not the
-        ' displayed full name.
+        ' displayed full name. With none selected the event keeps the allocation it had.
         Dim allocated As BSComboType = cbEventAllocatedTo.SelectedItem
         Dim strEventDateTime As String
 
@@ -247,7 +247,7 @@ Public Class frmEventUpdate
         strEventDateTime = dtpEventDate.Value.ToShortDateString & _
             " " & cbEventTime.Text & ":00"
 
-        cmd.Parameters.AddWithValue("@AllocatedTo", allocated.value)
+        cmd.Parameters.AddWithValue("@AllocatedTo", If(allocated.value, AllocatedTo))
         cmd.Parameters.AddWithValue("@EventDateTime", strEventDateTime)
         cmd.Parameters.AddWithValue("@Detail", tbEventDetail.Text)
         cmd.Parameters.AddWithValue("@ContactMethod", cbEventContactMethod.Text)
@@ -320,6 +320,7 @@ Public Class frmEventUpdate
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             VIPCRM.g_frmError.DBErrorMsg("Failure to update Event details for", cmd.CommandText, ex)
+            Return
         Finally
             VIPCRM.cnn1.Close()
         End Try

@@ -124,6 +124,19 @@ Public Class CompanyTabsTests
                    Assert.Equal("Done", row("CECompletedNote"))
                    Assert.Equal("COMPLETED", Main.lvEvents.Items(0).SubItems(4).Text)
                    Assert.StartsWith("Event Completed: 'Call back' by Jo admin", Rows("SELECT * FROM CompanyNotes WHERE CNCID = ? ORDER BY CNID DESC", cid).First()("CNDetail"))
+
+                   ' A user who is no admin changes an event that they raised for the admin: it stays the admin's.
+                   Execute("UPDATE CompanyEvents SET CEEventUsernameEntered = 'CLERK' WHERE CECID = ?", cid)
+                   Main.Username = "CLERK"
+                   Main.UserFullName = "Jo clerk"
+                   Main.AdminUser = False
+                   Main.lvEvents.Items(0).Selected = True
+                   Ui.WhenShown("PelvoTix: Update event", Sub(f) DirectCast(f, frmEventUpdate).btnUpdate.PerformClick())
+                   Main.btnEventUpdate.PerformClick()
+                   Main.Username = "ADMIN"
+                   Main.UserFullName = "Jo admin"
+                   Main.AdminUser = True
+                   Assert.Equal("ADMIN", Rows("SELECT * FROM CompanyEvents WHERE CECID = ?", cid).Single()("CEAllocatedTo"))
                End Sub)
     End Sub
 

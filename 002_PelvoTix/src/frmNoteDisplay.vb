@@ -93,7 +93,7 @@ Public Class frmNoteDisplay
         strNote = Trim(tbNoteDetail.Text)
         ' A mailto body cannot hold raw line breaks, so each line break becomes the URL-encoded
         ' carriage return.
-        strNote = strNote.Replace(vbNewLine, "%0d")
+        strNote = Uri.EscapeDataString(strNote.Replace(vbNewLine, vbCr))
 
         Try
             ' Opens whatever program is registered for mailto links; a failure to start it is

@@ -231,10 +231,10 @@ Public Class frmPrintDetails
 
         cmdData = New OleDbCommand(strSQL, VIPCRM.cnn1)
         cmdData.Parameters.AddWithValue("@CID", VIPCRM.CompanyID)
-        VIPCRM.cnn1.Open()
         intRecordCount = 0
 
         Try
+            VIPCRM.cnn1.Open()
             dtrData = cmdData.ExecuteReader
 
             ' Only the first matching company row is used. With no row, the company keywords stay

@@ -231,10 +231,12 @@ Public Class frmTemplateEditor
         ' The tag was upper-cased when the label was built, so every field is inserted in angle
         ' brackets as an upper-case keyword.
         addtext = "<" & clickedlabel.Tag & ">"
-        ' Set Text resets the caret and raises TextChanged, which overwrites CursorPos through
+        ' Setting SelectedText raises TextChanged, which overwrites CursorPos through
         ' SetCursorPos, so tmp keeps the position from before the insert. For example, CursorPos 5
         ' and tag ADDRESS insert "<ADDRESS>" (9 characters), leaving the caret at 14.
-        rtbReport.Text = rtbReport.Text.Substring(0, CursorPos) & addtext & rtbReport.Text.Substring(CursorPos, rtbReport.Text.Length - CursorPos)
+        rtbReport.SelectionStart = CursorPos
+        rtbReport.SelectionLength = 0
+        rtbReport.SelectedText = addtext
         CursorPos = tmp + addtext.Length
         rtbReport.Select()
         rtbReport.SelectionStart = CursorPos
@@ -255,9 +257,11 @@ Public Class frmTemplateEditor
 
     Private Sub rtbReport_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rtbReport.TextChanged
         SetCursorPos()
-        ' Any change to the text, including a load or a preview substitution, counts as a change
+        ' Any change to the text while it is editable, including a load, counts as a change
         ' here.
-        ChangeMade = True
+        If Not rtbReport.ReadOnly Then
+            ChangeMade = True
+        End If
     End Sub
 
     ''' <summary>
@@ -313,6 +317,7 @@ Public Class frmTemplateEditor
     Private Sub btnPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreview.Click
         If btnPreview.Text = "Preview OFF" Then
             btnPreview.Text = "Preview"
+            Dim wasChanged As Boolean = ChangeMade
             rtbReport.ReadOnly = False
             rtbReport.Select()
             rtbReport.SelectionStart = CursorPos
@@ -321,6 +326,7 @@ Public Class frmTemplateEditor
             ' Restoring the template returns the keywords and formatting that were in place before
             ' preview began.
             rtbReport.Rtf = m_saveRtb.Rtf
+            ChangeMade = wasChanged
             flp.Enabled = True
             rtbReport.BackColor = Color.White
             btnSaveAs.Enabled = True
@@ -331,8 +337,9 @@ Public Class frmTemplateEditor
             rtbReport.ReadOnly = True
             btnPreviewNext.Show()
             btnPreviewPrevious.Show()
-            ' Save As and Font are disabled while the box holds a filled-in record rather than the
+            ' Save, Save As and Font are disabled while the box holds a filled-in record rather than the
             ' template.
+            btnSave.Enabled = False
             btnSaveAs.Enabled = False
             btnFont.Enabled = False
             ' The template is copied aside before any substitution. ShowDBRec overwrites rtbReport

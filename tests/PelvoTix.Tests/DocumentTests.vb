@@ -128,8 +128,27 @@ Public Class DocumentTests
 
                    Ui.AnswerInput("New template", "Named")
                    editor.btnSaveAs.PerformClick()
+
+                   ' A field inserted into bold text leaves it bold.
+                   editor.rtbReport.Select(0, editor.rtbReport.TextLength)
+                   editor.rtbReport.SelectionFont = New Drawing.Font(editor.rtbReport.Font, Drawing.FontStyle.Bold)
+                   Ui.Click(editor.flp.Controls.OfType(Of LinkLabel).Single(Function(l) CStr(l.Tag) = "CTOWN"))
+                   Assert.Contains("<CTOWN>", editor.rtbReport.Text)
+                   editor.rtbReport.Select(editor.rtbReport.Text.IndexOf("<CNAME>"), 1)
+                   Assert.True(editor.rtbReport.SelectionFont.Bold)
                    editor.Close()
                    Assert.Contains("<CNAME>", File.ReadAllText(Path.Combine(Path.GetDirectoryName(Settings.DBLocation), "templates", "Named.rtf")))
+
+                   ' The saved template, changed and previewed, can't be saved with the record in it.
+                   Dim edit As New frmTemplateEditor
+                   edit.Show()
+                   edit.btnEdit.PerformClick()
+                   edit.flp.Controls.OfType(Of Button).Single(Function(b) b.Text = "Named").PerformClick()
+                   Ui.Click(edit.flp.Controls.OfType(Of LinkLabel).Single(Function(l) CStr(l.Tag) = "CTOWN"))
+                   Assert.True(edit.btnSave.Enabled)
+                   edit.btnPreview.PerformClick()
+                   Assert.False(edit.btnSave.Enabled)
+                   edit.Close()
                End Sub)
     End Sub
 

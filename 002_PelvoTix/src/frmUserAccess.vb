@@ -202,6 +202,7 @@ Public Class frmUserAccess
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             VIPCRM.g_frmError.DBErrorMsg("Unable to mark user as deleted :" & SelectedUser, cmd.CommandText, ex)
+            Exit Sub
         Finally
             VIPCRM.cnn1.Close()
         End Try

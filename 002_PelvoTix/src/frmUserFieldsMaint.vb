@@ -43,6 +43,8 @@ Public Class frmUserFieldsMaint
         UpdateUserField(2, tbUserFieldName2.Text, cbUserFieldType2.Text)
         UpdateUserField(3, tbUserFieldName3.Text, cbUserFieldType3.Text)
 
+        Me.Close()
+
     End Sub
 
     Private Sub UpdateUserField(ByVal no As Integer, ByVal name As String, ByVal type As String)
@@ -75,8 +77,6 @@ Public Class frmUserFieldsMaint
             ' Open can succeed.
             VIPCRM.cnn1.Close()
         End Try
-
-        Me.Close()
 
     End Sub
 

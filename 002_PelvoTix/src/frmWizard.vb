@@ -265,6 +265,7 @@ Public Class frmWizard
         Dim frm As New frmNewDB
         ' Shown modally. The wizard only continues once frmNewDB has closed.
         frm.ShowDialog()
+        frm.Dispose()
 
         ' Database has been sucessfully selected and setup
         ValidDatabase = True

@@ -221,6 +221,7 @@ Public Class frmPurchaseMaint
             cmdToDo.ExecuteNonQuery()
         Catch excpt As Exception
             VIPCRM.g_frmError.DBErrorMsg("Failure to insert new purchase", cmdToDo.CommandText, excpt)
+            Exit Sub
         Finally
             VIPCRM.cnn1.Close()
         End Try
@@ -253,6 +254,7 @@ Public Class frmPurchaseMaint
             cmdToDo.ExecuteNonQuery()
         Catch excpt As Exception
             VIPCRM.g_frmError.DBErrorMsg("Failure to update purchase", cmdToDo.CommandText, excpt)
+            Exit Sub
         Finally
             VIPCRM.cnn1.Close()
         End Try

@@ -361,17 +361,19 @@ Public Class VIPCRM
         End Try
     End Sub
 
-    ' Runs a command on cnn1; a failure goes to the error form.
-    Private Sub ExecuteCommand(ByVal cmd As OleDbCommand, ByVal message As String)
+    ' Runs a command on cnn1; a failure goes to the error form and gives False.
+    Private Function ExecuteCommand(ByVal cmd As OleDbCommand, ByVal message As String) As Boolean
         Try
             cnn1.Open()
             cmd.ExecuteNonQuery()
+            Return True
         Catch ex As Exception
             g_frmError.DBErrorMsg(message, cmd.CommandText, ex)
+            Return False
         Finally
             cnn1.Close()
         End Try
-    End Sub
+    End Function
 
 #End Region
 
@@ -604,7 +606,7 @@ Public Class VIPCRM
         Dim cmd As OleDbCommand = CompanyCommand("CCreateUsername", "CCreateTime", columns)
         If cmd Is Nothing Then Exit Sub
         cmd.CommandText = "INSERT INTO Companies (" & String.Join(",", columns) & ") VALUES (" & String.Join(",", columns.ConvertAll(Function(c) "?")) & ")"
-        ExecuteCommand(cmd, "Failure to add company: " & tbCompanyName.Text)
+        If Not ExecuteCommand(cmd, "Failure to add company: " & tbCompanyName.Text) Then Exit Sub
 
         ' The new company is the one with the highest CID.
         CompanySaved(QueryValue(New OleDbCommand("SELECT MAX(CID) FROM Companies", cnn1)), "CREATED")
@@ -616,7 +618,7 @@ Public Class VIPCRM
         If cmd Is Nothing Then Exit Sub
         cmd.Parameters.AddWithValue("@CID", CompanyID)
         cmd.CommandText = "UPDATE Companies SET " & String.Join(",", columns.ConvertAll(Function(c) c & " = ?")) & " WHERE CID = ?"
-        ExecuteCommand(cmd, "Failure to update company: " & Company)
+        If Not ExecuteCommand(cmd, "Failure to update company: " & Company) Then Exit Sub
         CompanySaved(CompanyID, "UPDATED")
     End Sub
 
@@ -631,7 +633,7 @@ Public Class VIPCRM
                                       "DELETE FROM Purchases WHERE PCID = ?", "DELETE FROM Companies WHERE CID = ?"}
             Dim cmd As New OleDbCommand(strSQL, cnn1)
             cmd.Parameters.AddWithValue("@CID", CompanyID)
-            ExecuteCommand(cmd, "Failure to delete company: " & Company)
+            If Not ExecuteCommand(cmd, "Failure to delete company: " & Company) Then Exit Sub
         Next
 
         Dim deleted As String = Company
@@ -771,7 +773,7 @@ Public Class VIPCRM
         cmd.Parameters.AddWithValue("@CEAllocatedTo", Username)
         cmd.Parameters.AddWithValue("@CEUpdateUsername", Username)
         cmd.Parameters.AddWithValue("@CEUpdateTime", Now)
-        ExecuteCommand(cmd, "Failure to add event to company: " & Company)
+        If Not ExecuteCommand(cmd, "Failure to add event to company: " & Company) Then Exit Sub
 
         Dim query As New OleDbCommand("SELECT MAX(CEID) FROM CompanyEvents WHERE CECID = ?", cnn1)
         query.Parameters.AddWithValue("@CECID", CompanyID)

@@ -42,7 +42,15 @@ Public Class DocumentTests
                    Dim before As New HashSet(Of String)(If(Directory.Exists(folder), Directory.GetFiles(folder), {}))
                    Dim pages As Integer = 0
                    AddHandler print.PrintDocument1.PrintPage, Sub() pages += 1
-                   Ui.WhenShown(print.PrintPreviewDialog1.Text, Sub(f) f.Close())
+                   Ui.WhenShown(print.PrintPreviewDialog1.Text, Sub(f)
+                                                                     ' The preview makes its pages when it is first painted.
+                                                                     For wait As Integer = 1 To 100
+                                                                         If pages > 0 Then Exit For
+                                                                         Application.DoEvents()
+                                                                         Threading.Thread.Sleep(50)
+                                                                     Next
+                                                                     f.Close()
+                                                                 End Sub)
                    print.btnPrintPreview.PerformClick()
                    Assert.Equal(1, pages)
                    pages = 0

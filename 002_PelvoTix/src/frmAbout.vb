@@ -56,7 +56,7 @@ Public Class frmAbout
 
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llLCwebsite.LinkClicked
+    Private Sub llLCwebsite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llLCwebsite.LinkClicked
         ' Launch failures are ignored so the About box stays usable.
         Try
             System.Diagnostics.Process.Start("http://www.design-studio.example")

@@ -394,7 +394,7 @@ Public Class frmCompanyHistory
     End Sub
 
 
-    Private Sub cbTXType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbFilterTXType.SelectedIndexChanged
+    Private Sub cbFilterTXType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbFilterTXType.SelectedIndexChanged
         LoadCompanyHistoryListView()
     End Sub
 

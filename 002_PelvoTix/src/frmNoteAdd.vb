@@ -52,7 +52,7 @@ Public Class frmNoteAdd
 
     End Sub
 
-    Private Sub frmAddNote_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmNoteAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         VIPCRM.SetupForm(Me)
         LoadNoteTypes()
 

@@ -563,7 +563,7 @@ Public Class frmTemplateEditor
 
 #Region "HELP AND TOOLTIPS"
 
-    Private Sub pbHelp01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbHelp33.Click
+    Private Sub pbHelp33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbHelp33.Click
         VIPCRM.DisplayHelp("33")
     End Sub
 

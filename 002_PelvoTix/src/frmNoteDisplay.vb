@@ -91,8 +91,8 @@ Public Class frmNoteDisplay
         ' Load note into a string
         Dim strNote As String
         strNote = Trim(tbNoteDetail.Text)
-        ' A mailto body cannot hold raw line breaks, so each line break becomes the URL-encoded
-        ' carriage return.
+        ' A mailto body is URL-encoded: each line break becomes a carriage return (%0D), and
+        ' characters such as & or # no longer cut the body short.
         strNote = Uri.EscapeDataString(strNote.Replace(vbNewLine, vbCr))
 
         Try

@@ -25,7 +25,7 @@ Public Class frmNewDB
     End Sub
 
     Private Sub btnCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreate.Click
-        If CreateDatabase(tbDatabase.Text) Then Me.Close()
+        If CreateDatabase(tbDatabase.Text) Then Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
     ''' <summary>

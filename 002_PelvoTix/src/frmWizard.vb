@@ -9,7 +9,7 @@ Public Class frmWizard
 
     ''' <summary>
     ''' Reset to False on Load. Set True only by the Yes path after DatabaseValid passes, or by the
-    ''' No path after frmNewDB closes, so callers can read it once the form has closed.
+    ''' No path once frmNewDB has created one, so callers can read it once the form has closed.
     ''' </summary>
     Public Property ValidDatabase() As Boolean
         Get
@@ -264,8 +264,10 @@ Public Class frmWizard
         ' New database form
         Dim frm As New frmNewDB
         ' Shown modally. The wizard only continues once frmNewDB has closed.
-        frm.ShowDialog()
+        Dim result As DialogResult = frm.ShowDialog()
         frm.Dispose()
+        ' Cancelled or closed with no database created: the wizard stays on this question.
+        If result <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         ' Database has been sucessfully selected and setup
         ValidDatabase = True

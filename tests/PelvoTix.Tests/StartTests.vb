@@ -6,8 +6,9 @@ Imports PelvoTix
 Public Class StartTests
 
     ''' <summary>
-    ''' Unregistered, with no database: the wizard registers a 14-day trial, the user creates a
-    ''' database, then the first user, an administrator, who logs in to the main screen.
+    ''' Unregistered, with no database: the wizard registers a 14-day trial, the user cancels the new
+    ''' database once, then creates one, then the first user, an administrator, who logs in to the
+    ''' main screen.
     ''' </summary>
     <Fact>
     Public Sub FirstRunRegistersATrialCreatesTheDatabaseAndTheFirstUser()
@@ -23,6 +24,10 @@ Public Class StartTests
                                                              wizard.btnNext.PerformClick()
                                                              wizard.tbEmail.Text = "jo@example.com"
                                                              wizard.btnNext.PerformClick()
+                                                             Ui.WhenShown("PelvoTix: New database", Sub(newDB) newDB.Close())
+                                                             wizard.btnNoDatabase.PerformClick()
+                                                             Assert.False(wizard.ValidDatabase)
+                                                             Assert.True(wizard.btnNoDatabase.Visible)
                                                              CreateDatabaseWhenAsked(database)
                                                              wizard.btnNoDatabase.PerformClick()
                                                              wizard.btnNext.PerformClick()
